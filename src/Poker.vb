@@ -426,7 +426,7 @@ Public Class Poker
             ' TwoPair comes only from row 0, so no wild cards occur here.
             Case Pair.TwoPair  'NN-NN-の型
                 For Count = 0 To Hand.GetUpperBound(0)
-                    If Hand(Count).isNormal Then
+                    If Hand(Count).isNormal AndAlso Me.CompositionArray(Count) = 1 Then
                         If CompositionFirst = GameCard.Number.Blank Then
                             Me.CompositionFirst = Hand(Count).Number
                         ElseIf Me.CompositionFirst <> Hand(Count).Number Then

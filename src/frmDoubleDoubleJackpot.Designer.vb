@@ -558,6 +558,7 @@ Partial Class frmDoubleDoubleJackpot
     Me.Controls.Add(Me.lblMessage)
     Me.Controls.Add(Me.MenuStrip1)
     Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+    Me.KeyPreview = True
     Me.MainMenuStrip = Me.MenuStrip1
     Me.Name = "frmDoubleDoubleJackpot"
     Me.Text = "Double Double Jackpot"

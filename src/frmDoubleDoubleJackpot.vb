@@ -193,7 +193,7 @@ Public Class frmDoubleDoubleJackpot
         lblPay(JBPH).BackColor = Color.FromArgb(192, 0, 0)
       End If
       Select Case JBPH
-        Case JBHand.RF, JBHand.SF, JBHand.A4F, JBHand.F4A, JBHand.FH, JBHand.ST
+        Case JBHand.RF, JBHand.SF, JBHand.A4F, JBHand.F4A, JBHand.FH, JBHand.FL, JBHand.ST
           ' These hands use all five cards, so all five bits are set: 31 = 0b11111.
           iComposition = 31
         Case JBHand.NH

@@ -246,7 +246,7 @@ Handles pbHand1.Click, pbHand2.Click, pbHand3.Click, pbHand4.Click, pbHand5.Clic
             lblPay(chkHand).BackColor = Color.FromArgb(192, 0, 0)
         End If
         Select Case chkHand
-            Case JBHand.RF, JBHand.SF, JBHand.FH, JBHand.[ST] 'Auto-Hold
+            Case JBHand.RF, JBHand.SF, JBHand.FH, JBHand.FL, JBHand.[ST] 'Auto-Hold
                 ' Bit i marks card i. 31 is binary 11111, which marks all five cards.
                 iPair = 31                  'バイナリ表示で、すべてHold
             Case JBHand.NH                  'NoHand

@@ -13,7 +13,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = My.Forms.frmHiandLo
+            Me.MainForm = My.Forms.frmMain
         End Sub
     End Class
 
