@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class PokerScreenTests
     Private Shared Function Open(ByVal Screen As Type) As Form
         Settings.Credit = 500
