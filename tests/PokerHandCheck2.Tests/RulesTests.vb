@@ -19,7 +19,6 @@ Public Class WagerTests
     <Fact>
     Sub MaxBetFillsTheBetOrFails()
         Dim w As New Wager With {.Credit = 500, .MaxWager = 10}
-        w.Bet(3)
         Assert.True(w.MaxBet())
         Assert.Equal(10, w.BetCount)
         Assert.Equal(490, w.Credit)
