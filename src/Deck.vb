@@ -57,6 +57,7 @@ Public Class Deck
         Next
 
         iRecordIndex = 0
+        rc = True
         Return rc
     End Function
 

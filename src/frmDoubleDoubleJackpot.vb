@@ -219,6 +219,10 @@ Public Class frmDoubleDoubleJackpot
     Dim JBPH As JBHand
     Dim i As Integer
 
+    ' Deal is off and the Tag leaves "Draw" during the draw animation, because DoEvents would
+    ' otherwise let a click run gameDraw again or change a hold.
+    btnDeal.Enabled = False
+    btnDeal.Tag = "Collect"
     lblMessage.Text = "GOOD LUCK"
     For i = 0 To 4
       If Not bHold(i) Then
@@ -279,13 +283,10 @@ Public Class frmDoubleDoubleJackpot
     Else
       lblMessage.Text = "WINNER!!"
     End If
-    btnBet.Enabled = True
-    btnMaxBet.Enabled = True
-    btnRepeatBet.Enabled = True
     ' Deal shows "Collect" while winnings count up, so a click sets bSkip instead of starting a
     ' new game.
     w.GameOver()
-    btnDeal.Tag = "Collect"
+    btnDeal.Enabled = True
     bSkip = False
     If iWin > 0 Then sndCoin.PlayLooping()
     ' Winnings move to Credit one unit at a time. DoEvents lets a Collect click set bSkip, which
@@ -303,6 +304,11 @@ Public Class frmDoubleDoubleJackpot
     sndCoin.Stop()
     ' Credit is saved only once the whole win has been counted in.
     My.Settings.Credit = w.Credit
+    ' The bets come on only after the count, because DoEvents would otherwise let one start a new
+    ' game inside it.
+    btnBet.Enabled = True
+    btnMaxBet.Enabled = True
+    btnRepeatBet.Enabled = True
     btnDeal.Tag = "Deal"
   End Sub
 #End Region

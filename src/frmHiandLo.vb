@@ -129,11 +129,15 @@ Public Class frmHiandLo
         End If
 
         '引いたカードが次に比べるカードになる
+        ' The Tag leaves "Collect" during the pause, because DoEvents would otherwise let a click
+        ' call or collect again before the drawn card becomes the base.
+        btnDeal.Tag = ""
         Application.DoEvents()
         Threading.Thread.Sleep(500)
         cBase = c
         pbCard1.Image = pbCard2.Image
         pbCard2.Image = My.Resources.back
+        btnDeal.Tag = "Collect"
     End Sub
 
     Private Sub gameEnd()

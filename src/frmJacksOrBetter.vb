@@ -153,7 +153,7 @@ Public Class frmJacksOrBetter
 
     Private Sub btnDeal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeal.Click
         ' The Tag holds the game state. It goes from "Deal" to "Draw" in gameStart, to "Collect"
-        ' during payout, and back to "Deal". gameHoldCard acts only in "Draw".
+        ' in gameDraw, and back to "Deal" after payout. gameHoldCard acts only in "Draw".
         Select Case btnDeal.Tag
             Case "Deal"
                 If w.BetCount <= 0 Then Exit Sub
@@ -275,6 +275,10 @@ Handles pbHand1.Click, pbHand2.Click, pbHand3.Click, pbHand4.Click, pbHand5.Clic
 
     Private Sub gameDraw()
         Dim i As Integer, chkHand As JBHand
+        ' Deal is off and the Tag leaves "Draw" during the draw animation, because DoEvents would
+        ' otherwise let a click run gameDraw again or change a hold.
+        btnDeal.Enabled = False
+        btnDeal.Tag = "Collect"
         lblMessage.Text = "GOOD LUCK"   'メッセージの表示
         '--- Holdしていないカードの削除
         For i = 0 To 4
@@ -351,14 +355,11 @@ Handles pbHand1.Click, pbHand2.Click, pbHand3.Click, pbHand4.Click, pbHand5.Clic
         Else
             lblMessage.Text = "WINNER!!"    'メッセージの表示
         End If
-        btnBet.Enabled = True
-        btnMaxBet.Enabled = True
-        btnRepeatBet.Enabled = True
         w.GameOver()
 
-        ' The Tag is set before payout so that clicking Deal during the count goes to the
+        ' Deal is on again before payout so that clicking it during the count goes to the
         ' "Collect" branch.
-        btnDeal.Tag = "Collect"
+        btnDeal.Enabled = True
         bSkip = False
         If iWin > 0 Then
             sndCoin.PlayLooping()           'サウンドの再生
@@ -379,6 +380,11 @@ Handles pbHand1.Click, pbHand2.Click, pbHand3.Click, pbHand4.Click, pbHand5.Clic
         sndCoin.Stop()                      'サウンドストップ
 
         My.Settings.Credit = w.Credit       'クレジットの保存
+        ' The bets come on only after the count, because DoEvents would otherwise let one start a
+        ' new game inside it.
+        btnBet.Enabled = True
+        btnMaxBet.Enabled = True
+        btnRepeatBet.Enabled = True
         btnDeal.Tag = "Deal"
     End Sub
 

@@ -1,7 +1,7 @@
 Public Class HiLoTests
-    ''' <summary>Hi-Lo Double after a deal of one credit, from a deck whose first two cards pass the test.</summary>
+    ''' <summary>Hi-Lo Double after a deal of one credit, from a deck whose first three cards pass the test.</summary>
     Private Shared Function Dealt(ByVal Test As Func(Of GameCard.Card(), Boolean)) As frmHiandLo
-        Dim seed As Integer = SeedWhere(2, Test)
+        Dim seed As Integer = SeedWhere(3, Test)
         Settings.Credit = 500
         Dim f As New frmHiandLo
         f.Show()
@@ -32,6 +32,17 @@ Public Class HiLoTests
         Using f = Dealt(AddressOf AceThenOther)
             f.btnLow.PerformClick()
             Assert.Equal("WINNER!!", f.lblMessage.Text)
+            Assert.Equal("2", f.lblWin.Text)
+            Assert.Equal("Collect", f.btnDeal.Tag)
+        End Using
+    End Sub
+
+    ''' <summary>A second High, clicked before the drawn card becomes the base, does nothing.</summary>
+    <Fact>
+    Sub CallDuringThePauseIsIgnored()
+        Using f = Dealt(Function(c) GameCard.Number.A < c(0).Number AndAlso c(0).Number < c(1).Number AndAlso c(1).Number < c(2).Number)
+            f.BeginInvoke(Sub() f.btnHigh.PerformClick())
+            f.btnHigh.PerformClick()
             Assert.Equal("2", f.lblWin.Text)
             Assert.Equal("Collect", f.btnDeal.Tag)
         End Using

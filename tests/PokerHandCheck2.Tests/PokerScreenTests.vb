@@ -70,6 +70,48 @@ Public Class PokerScreenTests
         End Using
     End Sub
 
+    ''' <summary>Holds card 1 and clicks Deal at the draw's first repaint, as a player who clicks during the animation.</summary>
+    <Theory>
+    <InlineData(GetType(frmJacksOrBetter))>
+    <InlineData(GetType(frmDoubleDoubleJackpot))>
+    Sub ClicksDuringTheDrawAreIgnored(ByVal Screen As Type)
+        Using f As Form = Open(Screen)
+            Reseed(1)
+            Click(f, "btnMaxBet")
+            f.BeginInvoke(Sub()
+                              CallPrivate(f, "gameHoldCard", 0)
+                              Click(f, "btnDeal")
+                          End Sub)
+            Click(f, "btnDeal")
+            Dim p As Poker = GetPrivate(f, "p")
+            Dim deck() As GameCard.Card = DealtCards(1, 10)
+            For i As Integer = 0 To 4
+                Assert.Equal(CallPrivate(f, "getCardName", deck(5 + i)), CallPrivate(f, "getCardName", p.Hand(i)))
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>A dealt winner is held and Max Bet clicked at the count's first repaint.</summary>
+    <Theory>
+    <InlineData(GetType(frmJacksOrBetter))>
+    <InlineData(GetType(frmDoubleDoubleJackpot))>
+    Sub BetsWaitUntilTheWinIsCounted(ByVal Screen As Type)
+        Dim seed As Integer = SeedWhere(5, Function(c) New Poker With {.Hand = c}.getPairHand >= Poker.Pair.ThreeOfAKind)
+        Using f As Form = Open(Screen)
+            Reseed(seed)
+            Click(f, "btnMaxBet")
+            For i As Integer = 0 To 4
+                CallPrivate(f, "gameHoldCard", i)
+            Next
+            f.BeginInvoke(Sub() Click(f, "btnMaxBet"))
+            Click(f, "btnDeal")
+            Dim win As Integer = CInt(Ctl(f, "lblWin").Text)
+            Assert.True(win > 0)
+            Assert.Equal(490 + win, Settings.Credit)
+            Assert.Equal((490 + win).ToString, Ctl(f, "lblCredit").Text)
+        End Using
+    End Sub
+
     <Fact>
     Sub CreditCarriesToTheNextGame()
         Using f As Form = Open(GetType(frmJacksOrBetter))
