@@ -59,7 +59,8 @@ Public Class frmHiandLo
     End Sub
 
     Private Sub btnDeal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeal.Click
-        ' The Tag goes from "Deal" to "Collect" in gameStart and back in gameEnd.
+        ' The Tag goes from "Deal" to "Collect" in gameStart and back in gameEnd; it is blank
+        ' during gameCall's pause.
         Select Case btnDeal.Tag
             Case "Deal"
                 If w.BetCount <= 0 Then Exit Sub
