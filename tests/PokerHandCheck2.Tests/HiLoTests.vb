@@ -8,6 +8,7 @@ Public Class HiLoTests
         f.btnBet.PerformClick()
         Reseed(seed)
         f.btnDeal.PerformClick()
+        WaitAsAPlayer()
         Return f
     End Function
 

@@ -102,6 +102,7 @@ Public Class PokerScreenTests
             Click(f, "btnMaxBet")
             For i As Integer = 0 To 4
                 CallPrivate(f, "gameHoldCard", i)
+                WaitAsAPlayer()
             Next
             f.BeginInvoke(Sub() Click(f, "btnMaxBet"))
             Click(f, "btnDeal")

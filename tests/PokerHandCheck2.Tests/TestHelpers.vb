@@ -50,6 +50,11 @@ Module TestHelpers
         Return seed
     End Function
 
+    ''' <summary>Waits between two clicks as a player does: Mono's sound player crashes when one sound starts before the last has ended.</summary>
+    Sub WaitAsAPlayer()
+        Threading.Thread.Sleep(100)
+    End Sub
+
     Function CallPrivate(ByVal Target As Object, ByVal Name As String, ByVal ParamArray Args() As Object) As Object
         Return Target.GetType().GetMethod(Name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, Args)
     End Function
