@@ -32,8 +32,8 @@ Public Class Deck
 
         For i = 1 To SetNumber
             'カードの挿入
-            For iSuit = 1 To 4
-                For iNum = 1 To 13
+            For iSuit = GameCard.Suit.SuitMin To GameCard.Suit.SuitMax
+                For iNum = GameCard.Number.NumberMin To GameCard.Number.NumberMax
                     ' The slot is set, then suit, then number, for example set 1, suit 2, number 5
                     ' gives 0 + 13 + 4 = 17.
                     iindex = (i - 1) * NormalDeckNumber

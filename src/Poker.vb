@@ -224,7 +224,7 @@ Public Class Poker
         Dim Count As Integer
 
         isFlash = True
-        If getCardCount() <> 5 Then
+        If getCardCount() <> HandCount Then
             isFlash = False
         Else
             For Count = 0 To 4
@@ -246,7 +246,7 @@ Public Class Poker
     ''' </summary>
     Public Function isStraight() As Boolean
         isStraight = False
-        If getCardCount() = 5 Then
+        If getCardCount() = HandCount Then
             If getPairCount() = 0 Then
                 If getHandDistance() <= 4 Then
                     isStraight = True
@@ -261,7 +261,7 @@ Public Class Poker
         Dim Count As Integer
 
         isRoyal = True
-        If getCardCount() <> 5 Then
+        If getCardCount() <> HandCount Then
             isRoyal = False
         ElseIf getPairCount() <> 0 Then
             isRoyal = False

@@ -194,10 +194,10 @@ Public Class frmDoubleDoubleJackpot
       End If
       Select Case JBPH
         Case JBHand.RF, JBHand.SF, JBHand.A4F, JBHand.F4A, JBHand.FH, JBHand.FL, JBHand.ST
-          ' These hands use all five cards, so all five bits are set: 31 = 0b11111.
-          iComposition = 31
+          ' These hands use all five cards, so all five bits are set: ALL = 0b11111.
+          iComposition = Poker.Composition.ALL
         Case JBHand.NH
-          iComposition = 0
+          iComposition = Poker.Composition.NoHand
         Case Else
           iComposition = .getPairComposition
       End Select

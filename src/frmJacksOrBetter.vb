@@ -247,10 +247,10 @@ Handles pbHand1.Click, pbHand2.Click, pbHand3.Click, pbHand4.Click, pbHand5.Clic
         End If
         Select Case chkHand
             Case JBHand.RF, JBHand.SF, JBHand.FH, JBHand.FL, JBHand.[ST] 'Auto-Hold
-                ' Bit i marks card i. 31 is binary 11111, which marks all five cards.
-                iPair = 31                  'バイナリ表示で、すべてHold
+                ' Bit i marks card i. ALL is binary 11111, which marks all five cards.
+                iPair = Poker.Composition.ALL       'バイナリ表示で、すべてHold
             Case JBHand.NH                  'NoHand
-                iPair = 0                   'バイナリ表示で、すべてDraw
+                iPair = Poker.Composition.NoHand    'バイナリ表示で、すべてDraw
             Case Else
                 iPair = p.getPairComposition()
         End Select
@@ -438,7 +438,7 @@ Handles pbHand1.Click, pbHand2.Click, pbHand3.Click, pbHand4.Click, pbHand5.Clic
             gameChkHand = JBHand.K3
         ElseIf pH = Poker.Pair.TwoPair Then                 '2 pair
             gameChkHand = JBHand.TP
-        ElseIf pH = Poker.Pair.OnePair And (p.CompositionFirst = GameCard.Number.A Or p.CompositionFirst >= 11) Then   'Jacks or Better
+        ElseIf pH = Poker.Pair.OnePair And (p.CompositionFirst = GameCard.Number.A Or p.CompositionFirst >= GameCard.Number.J) Then   'Jacks or Better
             gameChkHand = JBHand.JB
         End If
 

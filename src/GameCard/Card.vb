@@ -13,7 +13,7 @@ Public Class Card
     Public Property Number() As Number
         Set(ByVal Value As Number)
             ' Out-of-range ranks such as 0 or 14 are stored as Blank instead of raising an error.
-            If Value >= 1 And Value <= 13 Then
+            If Value >= Number.NumberMin And Value <= Number.NumberMax Then
                 NumberValue = Value
             Else
                 NumberValue = Number.Blank
@@ -27,7 +27,7 @@ Public Class Card
         Set(ByVal Value As Suit)
             SuitValue = Value
             ' Suits outside 1 to 4 are likewise stored as Blank.
-            If Value >= 1 And Value <= 4 Then
+            If Value >= Suit.SuitMin And Value <= Suit.SuitMax Then
                 SuitValue = Value
             Else
                 SuitValue = Suit.Blank
@@ -59,8 +59,8 @@ Public Class Card
         ' Any nonzero Wild makes the card abnormal, whatever its rank and suit.
         isNormal = False
         If WildValue = 0 Then
-            If SuitValue >= 1 And SuitValue <= 4 Then
-                If NumberValue >= 1 And NumberValue <= 13 Then
+            If SuitValue >= Suit.SuitMin And SuitValue <= Suit.SuitMax Then
+                If NumberValue >= Number.NumberMin And NumberValue <= Number.NumberMax Then
                     isNormal = True
                 End If
             End If
