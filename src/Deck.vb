@@ -17,7 +17,6 @@ Public Class Deck
         Dim iNum As Integer
         Dim iSuit As Integer
         Dim iindex As Integer
-        Dim rc As Boolean
 
         ' Negative counts leave the existing deck untouched.
         If SetNumber < 0 Or JokerNumber < 0 Then
@@ -57,8 +56,7 @@ Public Class Deck
         Next
 
         iRecordIndex = 0
-        rc = True
-        Return rc
+        Return True
     End Function
 
     ''' <summary>

@@ -88,7 +88,7 @@ Public Class frmHiandLo
         d.Create(1, 0)
         d.Shuffle(100)
         cBase = d.Draw
-        pbCard1.Image = CType(My.Resources.ResourceManager.GetObject(getCardName(cBase)), Image)
+        pbCard1.Image = My.Resources.ResourceManager.GetObject(getCardName(cBase))
         pbCard2.Image = My.Resources.back
         sndTramp.Play()
 
@@ -110,7 +110,7 @@ Public Class frmHiandLo
             d.Shuffle(100)
         End If
         c = d.Draw
-        pbCard2.Image = CType(My.Resources.ResourceManager.GetObject(getCardName(c)), Image)
+        pbCard2.Image = My.Resources.ResourceManager.GetObject(getCardName(c))
         sndTramp.Play()
 
         Select Case Math.Sign(getCardRank(c) - getCardRank(cBase))

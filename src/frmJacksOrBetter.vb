@@ -172,7 +172,7 @@ Public Class frmJacksOrBetter
     Private Sub pbHand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
 Handles pbHand1.Click, pbHand2.Click, pbHand3.Click, pbHand4.Click, pbHand5.Click
         ' The Tag values "0" to "4" are set in the designer and match the pbCard indices.
-        gameHoldCard(CType(sender.tag, Integer))
+        gameHoldCard(sender.tag)
     End Sub
 
     Private Sub w_ChangeCredit(ByVal Credit As Object) Handles w.ChangeCredit
@@ -233,7 +233,7 @@ Handles pbHand1.Click, pbHand2.Click, pbHand3.Click, pbHand4.Click, pbHand5.Clic
         'カードをめくって表示
         For i = 0 To 4
             p.Hand(i) = d.Draw
-            pbCard(i).Image = CType(My.Resources.ResourceManager.GetObject(getCardName(p.Hand(i))), Image)
+            pbCard(i).Image = My.Resources.ResourceManager.GetObject(getCardName(p.Hand(i)))
             Application.DoEvents()
             sndTramp.Play()
             Threading.Thread.Sleep(200)
@@ -303,7 +303,7 @@ Handles pbHand1.Click, pbHand2.Click, pbHand3.Click, pbHand4.Click, pbHand5.Clic
         For i = 0 To 4
             If Not bHold(i) Then
                 p.Hand(i) = d.Draw
-                pbCard(i).Image = CType(My.Resources.ResourceManager.GetObject(getCardName(p.Hand(i))), Image)
+                pbCard(i).Image = My.Resources.ResourceManager.GetObject(getCardName(p.Hand(i)))
                 Application.DoEvents()
                 sndTramp.Play()
                 Threading.Thread.Sleep(200)

@@ -50,8 +50,7 @@ Public Class Card
     Public Sub Clear()
         NumberValue = Number.Blank
         SuitValue = Suit.Blank
-        ' False is stored as 0, which isNormal reads as not wild.
-        WildValue = False
+        WildValue = 0
     End Sub
 
     ' カードが正常かどうか返す
