@@ -88,7 +88,7 @@ Public Class Deck
     End Sub
 
     Public Sub Shuffle(Optional ByVal Times As Integer = 100)
-        Dim t As New GameCard.Card
+        Dim t As GameCard.Card
         Dim i As Integer
         Dim j As Integer
         Dim ir As Integer

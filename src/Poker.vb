@@ -345,7 +345,6 @@ Public Class Poker
     Public Sub chkPairComposition()
         Dim CompositionHand As Pair
         Dim Count As Integer
-        Dim CompositionFlashCheck(13) As Object
         Dim CompositionResult As Integer
 
         ' Reset first so ranks that a hand does not have stay Blank.
